@@ -1788,3 +1788,138 @@ Public Class PizzaDBDataSet
         End Property
     End Class
 End Class
+
+Namespace PizzaDBDataSetTableAdapters
+    
+    '''<summary>
+    '''Fills one table of PizzaDBDataSet from the database of the setting PizzaDBConnectionString
+    '''and writes its changed rows back with INSERT, UPDATE and DELETE commands whose values are parameters.
+    '''</summary>
+    Public MustInherit Class SqliteTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Friend ReadOnly Adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter()
+        
+        Public Property ClearBeforeFill As Boolean = true
+        
+        '''<summary>A row is found by its key column, or, where the table has none, by all its original values (a NULL matches a NULL), one row at a time.</summary>
+        Protected Sub New(ByVal table As Global.System.Data.DataTable, ByVal key As String)
+            MyBase.New
+            Dim columns() As String = table.Columns.Cast(Of Global.System.Data.DataColumn)().Select(Function(c) c.ColumnName).ToArray()
+            Dim match() As String = If(key Is Nothing, columns, {key})
+            Dim where As String = String.Join(" AND ", match.Select(Function(c) c & " IS @Original_" & c))
+            If (key Is Nothing) Then
+                where = "rowid = (SELECT rowid FROM " & table.TableName & " WHERE " & where & " LIMIT 1)"
+            End If
+            Me.Adapter.SelectCommand = New Global.Mono.Data.Sqlite.SqliteCommand("SELECT " & String.Join(", ", columns) & " FROM " & table.TableName)
+            Me.Adapter.InsertCommand = NewCommand("INSERT INTO " & table.TableName & " (" & String.Join(", ", columns) & ") VALUES (" & String.Join(", ", columns.Select(Function(c) "@" & c)) & ")", columns, {})
+            Me.Adapter.UpdateCommand = NewCommand("UPDATE " & table.TableName & " SET " & String.Join(", ", columns.Select(Function(c) c & " = @" & c)) & " WHERE " & where, columns, match)
+            Me.Adapter.DeleteCommand = NewCommand("DELETE FROM " & table.TableName & " WHERE " & where, {}, match)
+            'TableAdapterManager.UpdateAll accepts the changes once all tables are saved.
+            Me.Adapter.AcceptChangesDuringUpdate = false
+        End Sub
+        
+        Private Shared Function NewCommand(ByVal text As String, ByVal current() As String, ByVal original() As String) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(text)
+            For Each column As String In current
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@" & column) With {.SourceColumn = column})
+            Next
+            For Each column As String In original
+                command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_" & column) With {.SourceColumn = column, .SourceVersion = Global.System.Data.DataRowVersion.Original})
+            Next
+            Return command
+        End Function
+        
+        Public Overridable Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
+            Using connection As New Global.Mono.Data.Sqlite.SqliteConnection(Global.Pizza_Order.My.MySettings.Default.PizzaDBConnectionString)
+                Me.Adapter.SelectCommand.Connection = connection
+                If (Me.ClearBeforeFill = true) Then
+                    dataTable.Clear
+                End If
+                Return Me.Adapter.Fill(dataTable)
+            End Using
+        End Function
+        
+        '''<summary>Runs the commands of these rows in the transaction.</summary>
+        Friend Function Update(ByVal dataRows() As Global.System.Data.DataRow, ByVal transaction As Global.Mono.Data.Sqlite.SqliteTransaction) As Integer
+            For Each command As Global.Mono.Data.Sqlite.SqliteCommand In {Me.Adapter.InsertCommand, Me.Adapter.UpdateCommand, Me.Adapter.DeleteCommand}
+                command.Connection = transaction.Connection
+                command.Transaction = transaction
+            Next
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    Partial Public Class CustomersTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New(New Global.Pizza_Order.PizzaDBDataSet.CustomersDataTable(), "PhoneNumber")
+        End Sub
+    End Class
+    
+    Partial Public Class OrdersTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New(New Global.Pizza_Order.PizzaDBDataSet.OrdersDataTable(), "OrderNumber")
+        End Sub
+    End Class
+    
+    Partial Public Class PizzasTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New(New Global.Pizza_Order.PizzaDBDataSet.PizzasDataTable(), Nothing)
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Saves all tables of PizzaDBDataSet in one transaction: inserts, then updates, then deletes.
+    '''</summary>
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder As UpdateOrderOption
+        
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        
+        Public Property CustomersTableAdapter As CustomersTableAdapter
+        
+        Public Property OrdersTableAdapter As OrdersTableAdapter
+        
+        Public Property PizzasTableAdapter As PizzasTableAdapter
+        
+        '''<summary>
+        '''Writes the DataSet's changes and, once they are committed, accepts them; on an error nothing
+        '''is written, the DataSet keeps its changes and the error is thrown. Returns the number of rows saved.
+        '''</summary>
+        Public Overridable Function UpdateAll(ByVal dataSet As Global.Pizza_Order.PizzaDBDataSet) As Integer
+            Dim adapters() As SqliteTableAdapter = {Me.CustomersTableAdapter, Me.OrdersTableAdapter, Me.PizzasTableAdapter}
+            Dim tables() As Global.System.Data.DataTable = {dataSet.Customers, dataSet.Orders, dataSet.Pizzas}
+            Dim result As Integer = 0
+            Using connection As New Global.Mono.Data.Sqlite.SqliteConnection(Global.Pizza_Order.My.MySettings.Default.PizzaDBConnectionString)
+                connection.Open
+                'Leaving this block without Commit rolls the transaction back.
+                Using transaction As Global.Mono.Data.Sqlite.SqliteTransaction = connection.BeginTransaction
+                    For Each state As Global.System.Data.DataViewRowState In {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent}
+                        For i As Integer = 0 To 2
+                            result = (result + adapters(i).Update(tables(i).Select("", "", state), transaction))
+                        Next
+                    Next
+                    For i As Integer = 2 To 0 Step -1
+                        result = (result + adapters(i).Update(tables(i).Select("", "", Global.System.Data.DataViewRowState.Deleted), transaction))
+                    Next
+                    transaction.Commit
+                End Using
+            End Using
+            dataSet.AcceptChanges
+            Return result
+        End Function
+        
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace

@@ -1,0 +1,124 @@
+Imports System.Data
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class PedidosTests
+    Public Sub New()
+        TestDatabase.Create()
+    End Sub
+
+    <Fact>
+    Public Sub StartLoadsEveryRowOfTheDatabase()
+        Using form = ShowForm()
+            Dim data = form.PizzaDBDataSet
+            Assert.Equal({"555-0101", "555-0202", "555-0303"}, data.Customers.Select(Function(c) c.PhoneNumber).OrderBy(Function(p) p))
+            Assert.Equal({1, 2, 3}, data.Orders.Select(Function(o) o.OrderNumber).OrderBy(Function(n) n))
+            Assert.Equal(4, data.Pizzas.Count)
+            Assert.Equal(25.5D, data.Orders.FindByOrderNumber(1).TotalCost)
+            Assert.Equal(New Date(2026, 12, 1, 12, 30, 0), data.Orders.FindByOrderNumber(1).OrderDate)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FecharClosesTheForm()
+        Using form = ShowForm()
+            form.Button1.PerformClick()
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridsShowTheSelectedCustomersOrdersAndTheSelectedOrdersPizzas()
+        Using form = ShowForm()
+            Assert.Equal({"555-0101", "555-0202", "555-0303"}, Column(form.CustomersDataGridView, "PhoneNumber"))
+            Assert.Equal({"1", "2"}, Column(form.OrdersDataGridView, "OrderNumber"))
+            Assert.Equal({"Pepperoni", "Cheese"}, Column(form.PizzasDataGridView, "Toppings"))
+            form.OrdersBindingSource.Position = 1
+            Application.DoEvents()
+            Assert.Equal({"Mushroom"}, Column(form.PizzasDataGridView, "Toppings"))
+            form.CustomersBindingSource.Position = 1
+            Application.DoEvents()
+            Assert.Equal({"3"}, Column(form.OrdersDataGridView, "OrderNumber"))
+            Assert.Equal({"555-0202"}, Column(form.OrdersDataGridView, "PhoneNumber"))
+            Assert.Equal({"Hawaiian"}, Column(form.PizzasDataGridView, "Toppings"))
+            form.CustomersBindingSource.Position = 2
+            Application.DoEvents()
+            Assert.Empty(Column(form.OrdersDataGridView, "OrderNumber"))
+            Assert.Empty(Column(form.PizzasDataGridView, "Toppings"))
+            form.CustomersBindingSource.Position = 0
+            Application.DoEvents()
+            Assert.Equal({"1", "2"}, Column(form.OrdersDataGridView, "OrderNumber"))
+            Assert.Equal({"Pepperoni", "Cheese"}, Column(form.PizzasDataGridView, "Toppings"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesAddedChangedAndDeletedRowsOfAllThreeTables()
+        Using form = ShowForm()
+            form.BindingNavigatorAddNewItem.PerformClick()
+            Dim customer = CType(form.CustomersBindingSource.Current, DataRowView)
+            customer("PhoneNumber") = "555-0404"
+            customer("FirstName") = "Dora"
+            customer.EndEdit()
+            Dim order = CType(form.OrdersBindingSource.AddNew(), DataRowView)
+            order("OrderNumber") = 4
+            order("TotalCost") = 9.5D
+            order.EndEdit()
+            Dim pizza = CType(form.PizzasBindingSource.AddNew(), DataRowView)
+            pizza("Toppings") = "Olives"
+            pizza.EndEdit()
+            form.PizzaDBDataSet.Customers.FindByPhoneNumber("555-0202").City = "Faro"
+            form.PizzaDBDataSet.Orders.FindByOrderNumber(2).TotalCost = 13D
+            form.PizzaDBDataSet.Pizzas.First(Function(p) p.Toppings = "Hawaiian").Cost = 19D
+            form.PizzaDBDataSet.Pizzas.First(Function(p) p.Toppings = "Cheese").Delete()
+            form.PizzaDBDataSet.Orders.FindByOrderNumber(3).Delete()
+            form.CustomersBindingSource.Position = 2
+            form.BindingNavigatorDeleteItem.PerformClick()
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+            Assert.False(form.PizzaDBDataSet.HasChanges())
+        End Using
+        Assert.Equal({"555-0101|Lisboa", "555-0202|Faro", "555-0404|"}, Query("SELECT PhoneNumber, City FROM Customers ORDER BY PhoneNumber"))
+        Assert.Equal({"555-0101|1|25.5", "555-0101|2|13", "555-0404|4|9.5"}, Query("SELECT PhoneNumber, OrderNumber, TotalCost FROM Orders ORDER BY OrderNumber"))
+        Assert.Equal({"1|Pepperoni|15.5", "2|Mushroom|12", "3|Hawaiian|19", "4|Olives|"}, Query("SELECT OrderNumber, Toppings, Cost FROM Pizzas ORDER BY OrderNumber"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveIncludesACellStillBeingEditedInTheOrdersGrid()
+        Using form = ShowForm()
+            Dim grid = form.OrdersDataGridView
+            form.ActiveControl = grid
+            grid.CurrentCell = grid.Rows(1).Cells(2)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "30"
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"30"}, Query("SELECT TotalCost FROM Orders WHERE OrderNumber = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsInItsLastTableWritesNothingAndKeepsTheChanges()
+        Using form = ShowForm()
+            Dim data = form.PizzaDBDataSet
+            data.Customers.AddCustomersRow("555-0505", "Eva", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            data.Orders.FindByOrderNumber(1).TotalCost = 40D
+            data.Customers.FindByPhoneNumber("555-0303").Delete()
+            Execute("DELETE FROM Customers WHERE PhoneNumber = '555-0303'")
+            Assert.Throws(Of DBConcurrencyException)(Sub() form.CustomersBindingNavigatorSaveItem.PerformClick())
+            Assert.Equal(DataRowState.Added, data.Customers.FindByPhoneNumber("555-0505").RowState)
+            Assert.Equal(DataRowState.Modified, data.Orders.FindByOrderNumber(1).RowState)
+            Assert.Equal(1, data.Customers.GetChanges(DataRowState.Deleted).Rows.Count)
+        End Using
+        Assert.Equal({"555-0101", "555-0202"}, Query("SELECT PhoneNumber FROM Customers ORDER BY PhoneNumber"))
+        Assert.Equal({"25.5"}, Query("SELECT TotalCost FROM Orders WHERE OrderNumber = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub DataSetConstraintsRefuseAMissingOrRepeatedPhoneNumber()
+        Using form = ShowForm()
+            Dim customers = form.PizzaDBDataSet.Customers
+            Assert.Throws(Of NoNullAllowedException)(Sub() customers.AddCustomersRow(Nothing, "Sem", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
+            Assert.Throws(Of ConstraintException)(Sub() customers.AddCustomersRow("555-0101", "Outra", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing))
+        End Using
+    End Sub
+End Class
