@@ -67,6 +67,9 @@ Public Class Pedidos
     Private Sub DataGridView_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomersDataGridView.MouseDown, OrdersDataGridView.MouseDown, PizzasDataGridView.MouseDown
         Dim grid As System.Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)
         If grid.DataSource IsNot Nothing AndAlso grid.NewRowIndex >= 0 AndAlso grid.HitTest(e.X, e.Y).RowIndex = grid.NewRowIndex Then
+            ' The rows above are committed first, so that the new row takes their keys.
+            Me.CustomersBindingSource.EndEdit()
+            Me.OrdersBindingSource.EndEdit()
             CType(grid.DataSource, System.Windows.Forms.BindingSource).AddNew()
         End If
     End Sub
