@@ -14,7 +14,8 @@ Public Class Pedidos
     End Sub
 
     Private Sub Pedidos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono loses the detail DataMembers and shows stale or blank rows: the grids are bound after the data is in.
+        ' Mono loses the detail DataMembers (and finds no "OrdersPizzas" without customers) and shows stale or blank
+        ' rows: the grids are bound after the data is in.
         Me.CustomersDataGridView.DataSource = Nothing
         Me.OrdersDataGridView.DataSource = Nothing
         Me.PizzasDataGridView.DataSource = Nothing
@@ -22,7 +23,9 @@ Public Class Pedidos
         Me.OrdersTableAdapter.Fill(Me.PizzaDBDataSet.Orders)
         Me.CustomersTableAdapter.Fill(Me.PizzaDBDataSet.Customers)
         Me.OrdersBindingSource.DataMember = "CustomersOrders"
-        Me.PizzasBindingSource.DataMember = "OrdersPizzas"
+        If Me.CustomersBindingSource.Count > 0 Then
+            Me.PizzasBindingSource.DataMember = "OrdersPizzas"
+        End If
         Me.CustomersDataGridView.DataSource = Me.CustomersBindingSource
         Me.OrdersDataGridView.DataSource = Me.OrdersBindingSource
         Me.PizzasDataGridView.DataSource = Me.PizzasBindingSource
