@@ -1,7 +1,9 @@
 Public Class Pedidos
     Private Sub CustomersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersBindingNavigatorSaveItem.Click
-        ' Commits a cell still being edited so the save includes it (Mono's grids commit it only on their own EndEdit).
+        ' Commits a cell still being edited so the save includes it (Mono's grids commit it only on their own EndEdit),
+        ' and drops a new row that was never typed into.
         Me.Validate()
+        Me.DropUntouchedNewRow()
         Me.CustomersDataGridView.EndEdit()
         Me.OrdersDataGridView.EndEdit()
         Me.PizzasDataGridView.EndEdit()
@@ -52,10 +54,9 @@ Public Class Pedidos
     End Sub
 
     Private Sub OrdersBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso Me.OrdersDataGridView.DataSource Is Nothing Then
+        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso Me.OrdersBindingSource.DataMember <> "" AndAlso Me.OrdersDataGridView.DataSource Is Nothing Then
             Me.OrdersDataGridView.DataSource = Me.OrdersBindingSource
-            Me.PizzasBindingSource.DataSource = Me.OrdersBindingSource
-            Me.PizzasBindingSource.DataMember = "OrdersPizzas"
+            Me.BindPizzas()
         End If
     End Sub
 
@@ -65,29 +66,122 @@ Public Class Pedidos
         End If
     End Sub
 
-    ' Also for Mono: a grid loses or doubles the row that its new-row line adds, and takes the first row added to an
-    ' empty list for that line; AddNew does not move to the new row. New rows are added by the BindingSource instead.
+    ' Also for Mono: a grid loses or doubles the row that its new-row line adds, takes the first row added to an empty
+    ' list for that line, and shows a committed row twice. The BindingSource adds the new row instead, the grid is bound
+    ' again after each added row, and a new row that is left before a value was typed into it is dropped again, as the
+    ' grid does on .NET (Mono's would commit it and fail on its empty key).
+    Private untouchedNewRow As System.Windows.Forms.BindingSource
+
     Private Sub DataGridView_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CustomersDataGridView.MouseDown, OrdersDataGridView.MouseDown, PizzasDataGridView.MouseDown
         Dim grid As System.Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)
-        If grid.DataSource IsNot Nothing AndAlso grid.NewRowIndex >= 0 AndAlso grid.HitTest(e.X, e.Y).RowIndex = grid.NewRowIndex Then
-            ' The rows above are committed first, so that the new row takes their keys.
+        ' Mono leaves no control focused when a cell editor of another grid closes.
+        grid.Focus()
+        If grid.DataSource IsNot Me.untouchedNewRow OrElse grid.HitTest(e.X, e.Y).RowIndex <> Me.untouchedNewRow.Position Then
+            Me.DropUntouchedNewRow()
+        End If
+        Me.AddNewRowAt(grid, grid.HitTest(e.X, e.Y).RowIndex)
+    End Sub
+
+    Private Sub DataGridView_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersDataGridView.CurrentCellChanged, OrdersDataGridView.CurrentCellChanged, PizzasDataGridView.CurrentCellChanged
+        Dim grid As System.Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)
+        If grid.CurrentCell IsNot Nothing Then
+            Me.AddNewRowAt(grid, grid.CurrentCell.RowIndex)
+        End If
+    End Sub
+
+    Private Sub AddNewRowAt(ByVal grid As System.Windows.Forms.DataGridView, ByVal rowIndex As Integer)
+        Dim source As System.Windows.Forms.BindingSource = CType(grid.DataSource, System.Windows.Forms.BindingSource)
+        If source IsNot Nothing AndAlso rowIndex = grid.NewRowIndex AndAlso rowIndex = source.Count Then
+            ' The rows so far are committed first, and the detail list is made anew, so that the new row takes their keys.
+            Me.DropUntouchedNewRow()
             Me.CustomersBindingSource.EndEdit()
             Me.OrdersBindingSource.EndEdit()
-            CType(grid.DataSource, System.Windows.Forms.BindingSource).AddNew()
+            Me.PizzasBindingSource.EndEdit()
+            If grid Is Me.OrdersDataGridView Then
+                Me.BindOrders()
+            ElseIf grid Is Me.PizzasDataGridView Then
+                Me.BindPizzas()
+            End If
+            source.AddNew()
+            grid.Focus()
+        End If
+    End Sub
+
+    Private Sub DataGridView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellValueChanged, OrdersDataGridView.CellValueChanged, PizzasDataGridView.CellValueChanged
+        Me.untouchedNewRow = Nothing
+    End Sub
+
+    Private Sub DataGridView_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CustomersDataGridView.KeyDown, OrdersDataGridView.KeyDown, PizzasDataGridView.KeyDown
+        ' These keys leave the new row for a row above it.
+        If e.KeyCode = System.Windows.Forms.Keys.Up OrElse e.KeyCode = System.Windows.Forms.Keys.PageUp Then
+            Me.DropUntouchedNewRow()
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        ' Runs before the navigator deletes the row: Mono's grid would keep the row's cell editor open.
+        Me.CustomersDataGridView.EndEdit()
+    End Sub
+
+    Private Sub DropUntouchedNewRow()
+        Dim source As System.Windows.Forms.BindingSource = Me.untouchedNewRow
+        If source IsNot Nothing AndAlso Not Me.GridOf(source).IsCurrentCellDirty Then
+            Me.untouchedNewRow = Nothing
+            Me.GridOf(source).DataSource = Nothing
+            source.CancelEdit()
+            Me.GridOf(source).DataSource = source
         End If
     End Sub
 
     Private Sub BindingSource_AddingNew(ByVal sender As System.Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
-        If CType(sender, System.Windows.Forms.BindingSource).Count = 0 Then
+        Me.untouchedNewRow = CType(sender, System.Windows.Forms.BindingSource)
+        If Me.untouchedNewRow.Count = 0 Then
             Me.GridOf(sender).DataSource = Nothing
         End If
     End Sub
 
     Private Sub BindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
-            Me.GridOf(sender).DataSource = sender
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(sender, System.Windows.Forms.BindingSource)(e.NewIndex).IsNew Then
+            Me.BindGrid(sender)
             CType(sender, System.Windows.Forms.BindingSource).Position = e.NewIndex
+            If sender Is Me.OrdersBindingSource Then
+                Me.BindPizzas()
+            ElseIf sender Is Me.CustomersBindingSource AndAlso Me.CustomersBindingSource.Count = 1 Then
+                ' The first customer: the orders list was set up without customers.
+                Me.BindOrders()
+            End If
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            ' A row is committed, maybe while the grid moves to another row: the grid is bound again after that.
+            If sender Is Me.untouchedNewRow Then
+                Me.untouchedNewRow = Nothing
+            End If
+            Me.BeginInvoke(New System.Action(Of Object)(AddressOf Me.BindGrid), sender)
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted AndAlso sender Is Me.untouchedNewRow Then
+            ' The grid adds a row when the deleted row was its last one.
+            Me.DropUntouchedNewRow()
         End If
+    End Sub
+
+    Private Sub BindGrid(ByVal source As Object)
+        Me.GridOf(source).DataSource = Nothing
+        Me.GridOf(source).DataSource = source
+    End Sub
+
+    ' The current customer's orders list is made anew; the orders grid and the pizzas follow once it is there.
+    Private Sub BindOrders()
+        Me.CustomersBindingSource_CurrentChanged(Me, System.EventArgs.Empty)
+        Me.OrdersBindingSource.DataSource = Nothing
+        Me.OrdersBindingSource.DataSource = Me.CustomersBindingSource
+        Me.OrdersBindingSource.DataMember = "CustomersOrders"
+    End Sub
+
+    ' The current order's pizzas list is made anew (also for a new or just committed order); the pizzas grid is bound
+    ' again once it is there.
+    Private Sub BindPizzas()
+        Me.PizzasDataGridView.DataSource = Nothing
+        Me.PizzasBindingSource.DataSource = Nothing
+        Me.PizzasBindingSource.DataSource = Me.OrdersBindingSource
+        Me.PizzasBindingSource.DataMember = "OrdersPizzas"
     End Sub
 
     Private Function GridOf(ByVal source As Object) As System.Windows.Forms.DataGridView

@@ -54,6 +54,46 @@ Public Class PedidosTests
     End Sub
 
     <Fact>
+    Public Sub NewRowLinesAddAnOrderForTheSelectedCustomerAndAPizzaForTheSelectedOrder()
+        Using form = ShowForm()
+            form.CustomersBindingSource.Position = 2
+            Application.DoEvents()
+            Dim orders = form.OrdersDataGridView
+            orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
+            orders.CurrentCell = orders.Rows(0).Cells(3)
+            orders.BeginEdit(True)
+            orders.EditingControl.Text = "7"
+            orders.EndEdit()
+            Dim pizzas = form.PizzasDataGridView
+            pizzas.CurrentCell = pizzas.Rows(pizzas.NewRowIndex).Cells(0)
+            Application.DoEvents()
+            Assert.Equal({"555-0303"}, Column(orders, "PhoneNumber"))
+            Assert.Equal({"7"}, Column(orders, "OrderNumber"))
+            Assert.Equal({"7"}, Column(pizzas, "OrderNumber"))
+            ' The pizza was never typed into: Save drops it.
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"555-0303|7"}, Query("SELECT PhoneNumber, OrderNumber FROM Orders WHERE OrderNumber = 7"))
+        Assert.Empty(Query("SELECT * FROM Pizzas WHERE OrderNumber = 7"))
+    End Sub
+
+    <Fact>
+    Public Sub OnAnEmptyDatabaseTheFirstCustomerTakesAnOrder()
+        Execute("DELETE FROM Pizzas; DELETE FROM Orders; DELETE FROM Customers")
+        Using form = ShowForm()
+            Dim customers = form.CustomersDataGridView
+            customers.CurrentCell = customers.Rows(customers.NewRowIndex).Cells(0)
+            customers.BeginEdit(True)
+            customers.EditingControl.Text = "555-0909"
+            customers.EndEdit()
+            Dim orders = form.OrdersDataGridView
+            orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
+            Application.DoEvents()
+            Assert.Equal({"555-0909"}, Column(orders, "PhoneNumber"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesAddedChangedAndDeletedRowsOfAllThreeTables()
         Using form = ShowForm()
             form.BindingNavigatorAddNewItem.PerformClick()
