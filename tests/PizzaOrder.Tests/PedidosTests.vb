@@ -61,9 +61,7 @@ Public Class PedidosTests
             Dim orders = form.OrdersDataGridView
             orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
             orders.CurrentCell = orders.Rows(0).Cells(3)
-            orders.BeginEdit(True)
-            orders.EditingControl.Text = "7"
-            orders.EndEdit()
+            TypeIntoCurrentCell(orders, "7")
             Dim pizzas = form.PizzasDataGridView
             pizzas.CurrentCell = pizzas.Rows(pizzas.NewRowIndex).Cells(0)
             Application.DoEvents()
@@ -83,9 +81,7 @@ Public Class PedidosTests
         Using form = ShowForm()
             Dim customers = form.CustomersDataGridView
             customers.CurrentCell = customers.Rows(customers.NewRowIndex).Cells(0)
-            customers.BeginEdit(True)
-            customers.EditingControl.Text = "555-0909"
-            customers.EndEdit()
+            TypeIntoCurrentCell(customers, "555-0909")
             Dim orders = form.OrdersDataGridView
             orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
             Application.DoEvents()

@@ -54,6 +54,13 @@ INSERT INTO Pizzas VALUES (3,'Yes','Large','Hawaiian',18.75,NULL);"
         Return form
     End Function
 
+    ''' <summary>Types a value into a grid's current cell as a user does, and ends the edit.</summary>
+    Friend Sub TypeIntoCurrentCell(grid As DataGridView, text As String)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
     ''' <summary>The values of one column of a grid's rows, without its new-row line.</summary>
     Friend Function Column(grid As DataGridView, name As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.OwningColumn.DataPropertyName = name).Value, Globalization.CultureInfo.InvariantCulture)).ToArray()
