@@ -123,6 +123,21 @@ Public Class Pedidos
         Me.CustomersDataGridView.EndEdit()
     End Sub
 
+    ' For Mono: its BindingNavigator does not move to the position typed into its box (on Enter or when the box is left).
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        If e.KeyCode = System.Windows.Forms.Keys.Enter Then
+            Me.BindingNavigatorPositionItem_Leave(sender, e)
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorPositionItem.Leave
+        Dim position As Integer
+        If Integer.TryParse(Me.BindingNavigatorPositionItem.Text, position) Then
+            Me.CustomersBindingSource.Position = position - 1
+        End If
+        Me.BindingNavigatorPositionItem.Text = (Me.CustomersBindingSource.Position + 1).ToString()
+    End Sub
+
     Private Sub DropUntouchedNewRow()
         Dim source As System.Windows.Forms.BindingSource = Me.untouchedNewRow
         If source IsNot Nothing AndAlso Not Me.GridOf(source).IsCurrentCellDirty Then

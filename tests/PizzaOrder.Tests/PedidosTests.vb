@@ -90,6 +90,23 @@ Public Class PedidosTests
     End Sub
 
     <Fact>
+    Public Sub APositionTypedIntoTheNavigatorSelectsThatCustomer()
+        Using form = ShowForm()
+            Dim box = form.BindingNavigatorPositionItem.TextBox
+            Dim pressEnter = Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+            box.Text = "3"
+            pressEnter()
+            Application.DoEvents()
+            Assert.Equal(2, form.CustomersBindingSource.Position)
+            Assert.Empty(Column(form.OrdersDataGridView, "OrderNumber"))
+            box.Text = "x"
+            pressEnter()
+            Assert.Equal(2, form.CustomersBindingSource.Position)
+            Assert.Equal("3", box.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesAddedChangedAndDeletedRowsOfAllThreeTables()
         Using form = ShowForm()
             form.BindingNavigatorAddNewItem.PerformClick()
