@@ -39,7 +39,17 @@ Public Class Pedidos
             AddHandler source.AddingNew, AddressOf BindingSource_AddingNew
             AddHandler source.ListChanged, AddressOf BindingSource_ListChanged
         Next
+        RemoveHandler System.Windows.Forms.Application.ThreadException, AddressOf Application_ThreadException
+        AddHandler System.Windows.Forms.Application.ThreadException, AddressOf Application_ThreadException
 
+    End Sub
+
+    ' Also for Mono: it ends the program on an exception in an event handler unless a handler shows the dialog that .NET
+    ' shows; its Abort button ends the program, Ignore goes on.
+    Private Shared Sub Application_ThreadException(ByVal sender As System.Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        Using dialog As New System.Windows.Forms.ThreadExceptionDialog(e.Exception)
+            dialog.ShowDialog()
+        End Using
     End Sub
 
     ' Also for Mono: a detail grid is unbound while the row above it changes, and bound again once its list is replaced.
@@ -85,7 +95,14 @@ Public Class Pedidos
     Private Sub DataGridView_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersDataGridView.CurrentCellChanged, OrdersDataGridView.CurrentCellChanged, PizzasDataGridView.CurrentCellChanged
         Dim grid As System.Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)
         If grid.CurrentCell IsNot Nothing Then
-            Me.AddNewRowAt(grid, grid.CurrentCell.RowIndex)
+            Try
+                Me.AddNewRowAt(grid, grid.CurrentCell.RowIndex)
+            Catch ex As System.Exception
+                ' Also for Mono: an exception while a grid handles a key (e.g. Enter) would end the program without
+                ' Application.ThreadException; the grid is bound again so that it adds no row of its own.
+                System.Windows.Forms.Application.OnThreadException(ex)
+                Me.BindGrid(grid.DataSource)
+            End Try
         End If
     End Sub
 
