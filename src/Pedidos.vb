@@ -52,15 +52,32 @@ Public Class Pedidos
         End Using
     End Sub
 
-    ' Also for Mono: a detail grid is unbound while the row above it changes, and bound again once its list is replaced.
+    ' Also for Mono: a detail grid is unbound while the row above it changes, and bound again once its list is replaced;
+    ' what was typed into it is committed first.
     Private Sub CustomersBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.EndDetailEdit(Me.OrdersBindingSource)
+        Me.OrdersBindingSource_CurrentChanged(sender, e)
         Me.OrdersDataGridView.DataSource = Nothing
-        Me.PizzasDataGridView.DataSource = Nothing
         Me.PizzasBindingSource.DataSource = Nothing
     End Sub
 
     Private Sub OrdersBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.EndDetailEdit(Me.PizzasBindingSource)
         Me.PizzasDataGridView.DataSource = Nothing
+    End Sub
+
+    Private Sub EndDetailEdit(ByVal source As System.Windows.Forms.BindingSource)
+        If source Is Me.untouchedNewRow Then
+            Me.DropUntouchedNewRow()
+        End If
+        Try
+            Me.GridOf(source).EndEdit()
+            source.EndEdit()
+        Catch ex As System.Exception
+            ' A row that cannot be committed stays with the row above it: the error is shown and the row dropped.
+            System.Windows.Forms.Application.OnThreadException(ex)
+            source.CancelEdit()
+        End Try
     End Sub
 
     Private Sub OrdersBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
@@ -157,7 +174,8 @@ Public Class Pedidos
 
     Private Sub DropUntouchedNewRow()
         Dim source As System.Windows.Forms.BindingSource = Me.untouchedNewRow
-        If source IsNot Nothing AndAlso Not Me.GridOf(source).IsCurrentCellDirty Then
+        ' Mono's IsCurrentCellDirty stays False while a value is typed; the cell's editor knows it.
+        If source IsNot Nothing AndAlso Not (Me.GridOf(source).IsCurrentCellInEditMode AndAlso CType(Me.GridOf(source).EditingControl, System.Windows.Forms.IDataGridViewEditingControl).EditingControlValueChanged) Then
             Me.untouchedNewRow = Nothing
             Me.GridOf(source).DataSource = Nothing
             source.CancelEdit()

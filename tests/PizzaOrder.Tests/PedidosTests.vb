@@ -90,6 +90,40 @@ Public Class PedidosTests
     End Sub
 
     <Fact>
+    Public Sub ValuesLeftInACellEditorAreKeptOnSaveAndOnAMoveToAnotherCustomer()
+        Using form = ShowForm()
+            Dim customers = form.CustomersDataGridView
+            form.ActiveControl = customers
+            form.BindingNavigatorAddNewItem.PerformClick()
+            customers.BeginEdit(True)
+            customers.EditingControl.Text = "555-0404"
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+            ' A new pizza typed into, then a click on another customer.
+            form.CustomersBindingSource.Position = 1
+            Application.DoEvents()
+            Dim pizzas = form.PizzasDataGridView
+            form.ActiveControl = pizzas
+            pizzas.CurrentCell = pizzas.Rows(pizzas.NewRowIndex).Cells(0)
+            pizzas.CurrentCell = pizzas.Rows(1).Cells(3)
+            TypeIntoCurrentCell(pizzas, "Olives")
+            customers.CurrentCell = customers.Rows(2).Cells(1)
+            Application.DoEvents()
+            ' A new order's number still in its editor, then the navigator moves to another customer.
+            Dim orders = form.OrdersDataGridView
+            form.ActiveControl = orders
+            orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
+            orders.CurrentCell = orders.Rows(0).Cells(3)
+            orders.BeginEdit(True)
+            orders.EditingControl.Text = "7"
+            form.BindingNavigatorMoveFirstItem.PerformClick()
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"555-0404"}, Query("SELECT PhoneNumber FROM Customers WHERE PhoneNumber = '555-0404'"))
+        Assert.Equal({"3|Hawaiian", "3|Olives"}, Query("SELECT OrderNumber, Toppings FROM Pizzas WHERE OrderNumber = 3 ORDER BY rowid"))
+        Assert.Equal({"555-0303|7"}, Query("SELECT PhoneNumber, OrderNumber FROM Orders WHERE OrderNumber = 7"))
+    End Sub
+
+    <Fact>
     Public Sub APositionTypedIntoTheNavigatorSelectsThatCustomer()
         Using form = ShowForm()
             Dim box = form.BindingNavigatorPositionItem.TextBox
