@@ -95,8 +95,7 @@ Public Class PedidosTests
             Dim customers = form.CustomersDataGridView
             form.ActiveControl = customers
             form.BindingNavigatorAddNewItem.PerformClick()
-            customers.BeginEdit(True)
-            customers.EditingControl.Text = "555-0404"
+            TypeIntoCurrentCell(customers, "555-0404", endEdit:=False)
             form.CustomersBindingNavigatorSaveItem.PerformClick()
             ' A new pizza typed into, then a click on another customer.
             form.CustomersBindingSource.Position = 1
@@ -113,8 +112,7 @@ Public Class PedidosTests
             form.ActiveControl = orders
             orders.CurrentCell = orders.Rows(orders.NewRowIndex).Cells(0)
             orders.CurrentCell = orders.Rows(0).Cells(3)
-            orders.BeginEdit(True)
-            orders.EditingControl.Text = "7"
+            TypeIntoCurrentCell(orders, "7", endEdit:=False)
             form.BindingNavigatorMoveFirstItem.PerformClick()
             form.CustomersBindingNavigatorSaveItem.PerformClick()
         End Using
@@ -176,8 +174,7 @@ Public Class PedidosTests
             Dim grid = form.OrdersDataGridView
             form.ActiveControl = grid
             grid.CurrentCell = grid.Rows(1).Cells(2)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = "30"
+            TypeIntoCurrentCell(grid, "30", endEdit:=False)
             form.CustomersBindingNavigatorSaveItem.PerformClick()
         End Using
         Assert.Equal({"30"}, Query("SELECT TotalCost FROM Orders WHERE OrderNumber = 2"))

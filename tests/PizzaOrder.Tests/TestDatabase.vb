@@ -54,11 +54,11 @@ INSERT INTO Pizzas VALUES (3,'Yes','Large','Hawaiian',18.75,NULL);"
         Return form
     End Function
 
-    ''' <summary>Types a value into a grid's current cell as a user does, and ends the edit.</summary>
-    Friend Sub TypeIntoCurrentCell(grid As DataGridView, text As String)
+    ''' <summary>Types a value into a grid's current cell as a user does, and ends the edit unless told not to.</summary>
+    Friend Sub TypeIntoCurrentCell(grid As DataGridView, text As String, Optional endEdit As Boolean = True)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
-        grid.EndEdit()
+        If endEdit Then grid.EndEdit()
     End Sub
 
     ''' <summary>The values of one column of a grid's rows, without its new-row line.</summary>
