@@ -141,6 +141,34 @@ Public Class Pedidos
         End If
     End Sub
 
+    ' Also for Mono: its grid writes a typed value into the row at once, and a row that then leaves its list (given another
+    ' order or customer) or moves in a sorted grid ends the program while the grid moves on. As on .NET, the row is edited
+    ' until it is left; it is committed once the grid has moved, and the row moved to stays the current one.
+    Private Sub DataGridView_CellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles CustomersDataGridView.CellBeginEdit, OrdersDataGridView.CellBeginEdit, PizzasDataGridView.CellBeginEdit
+        TryCast(CType(sender, System.Windows.Forms.DataGridView).Rows(e.RowIndex).DataBoundItem, System.ComponentModel.IEditableObject)?.BeginEdit()
+    End Sub
+
+    Private Sub DataGridView_RowLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.RowLeave, OrdersDataGridView.RowLeave, PizzasDataGridView.RowLeave
+        Dim grid As System.Windows.Forms.DataGridView = CType(sender, System.Windows.Forms.DataGridView)
+        Dim row As System.Data.DataRowView = TryCast(grid.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView)
+        If row IsNot Nothing AndAlso row.Row.HasVersion(System.Data.DataRowVersion.Proposed) AndAlso Not row.IsNew Then
+            Dim values() As Object = row.Row.ItemArray
+            row.CancelEdit()
+            Me.BeginInvoke(New System.Action(Of System.Windows.Forms.BindingSource, System.Data.DataRow, Object())(AddressOf Me.CommitRow), grid.DataSource, row.Row, values)
+        End If
+    End Sub
+
+    Private Sub CommitRow(ByVal source As System.Windows.Forms.BindingSource, ByVal row As System.Data.DataRow, ByVal values() As Object)
+        Dim current As Object = source.Current
+        Try
+            row.ItemArray = values
+        Catch ex As System.Exception
+            ' A row that cannot be committed keeps its former values: the error is shown.
+            System.Windows.Forms.Application.OnThreadException(ex)
+        End Try
+        source.Position = source.IndexOf(current)
+    End Sub
+
     Private Sub DataGridView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellValueChanged, OrdersDataGridView.CellValueChanged, PizzasDataGridView.CellValueChanged
         Me.untouchedNewRow = Nothing
     End Sub

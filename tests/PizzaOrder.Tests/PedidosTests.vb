@@ -122,6 +122,42 @@ Public Class PedidosTests
     End Sub
 
     <Fact>
+    Public Sub ARowGivenAnotherOrderCustomerOrPlaceInTheSortMovesThereWhenTheGridMovesOn()
+        Using form = ShowForm()
+            Dim pizzas = form.PizzasDataGridView
+            form.ActiveControl = pizzas
+            pizzas.CurrentCell = pizzas.Rows(0).Cells(0)
+            TypeIntoCurrentCell(pizzas, "2", endEdit:=False)
+            pizzas.CurrentCell = pizzas.Rows(1).Cells(3)
+            Application.DoEvents()
+            Assert.Equal({"Cheese"}, Column(pizzas, "Toppings"))
+            Dim orders = form.OrdersDataGridView
+            form.ActiveControl = orders
+            orders.CurrentCell = orders.Rows(0).Cells(0)
+            TypeIntoCurrentCell(orders, "555-0303", endEdit:=False)
+            orders.CurrentCell = orders.Rows(1).Cells(2)
+            Application.DoEvents()
+            Assert.Equal({"2"}, Column(orders, "OrderNumber"))
+            Assert.Equal({"Pepperoni", "Mushroom"}, Column(pizzas, "Toppings"))
+            ' In a sorted grid the row takes its new place and the row moved to stays the current one.
+            Dim customers = form.CustomersDataGridView
+            form.ActiveControl = customers
+            customers.Sort(customers.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
+            customers.CurrentCell = customers.Rows(0).Cells(1)
+            TypeIntoCurrentCell(customers, "Zeca", endEdit:=False)
+            customers.CurrentCell = customers.Rows(1).Cells(1)
+            Application.DoEvents()
+            Assert.Equal({"Bruno", "Carla", "Zeca"}, Column(customers, "FirstName"))
+            Assert.Equal("Bruno", CType(form.CustomersBindingSource.Current, DataRowView)("FirstName"))
+            Assert.Equal({"3"}, Column(orders, "OrderNumber"))
+            form.CustomersBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"555-0303|1", "555-0101|2", "555-0202|3"}, Query("SELECT PhoneNumber, OrderNumber FROM Orders ORDER BY OrderNumber"))
+        Assert.Equal({"2|Pepperoni", "1|Cheese"}, Query("SELECT OrderNumber, Toppings FROM Pizzas WHERE OrderNumber < 3 AND Toppings <> 'Mushroom' ORDER BY rowid"))
+        Assert.Equal({"Zeca"}, Query("SELECT FirstName FROM Customers WHERE PhoneNumber = '555-0101'"))
+    End Sub
+
+    <Fact>
     Public Sub APositionTypedIntoTheNavigatorSelectsThatCustomer()
         Using form = ShowForm()
             Dim box = form.BindingNavigatorPositionItem.TextBox
