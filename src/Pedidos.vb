@@ -142,9 +142,10 @@ Public Class Pedidos
     End Sub
 
     ' Also for Mono: its grid writes a typed value into the row at once, and a row that then leaves its list (given another
-    ' order or customer) or moves in a sorted grid ends the program while the grid moves on. As on .NET, the row is edited
-    ' until it is left; it is committed once the grid has moved, and the row moved to stays the current one.
-    Private Sub DataGridView_CellBeginEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles CustomersDataGridView.CellBeginEdit, OrdersDataGridView.CellBeginEdit, PizzasDataGridView.CellBeginEdit
+    ' order or customer) or moves in a sorted grid ends the program, or takes the value into the next rows, while the grid
+    ' moves on. As on .NET, the row is edited until it is left; it is committed once the grid has moved, and the row moved
+    ' to stays the current one.
+    Private Sub DataGridView_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomersDataGridView.CellValidated, OrdersDataGridView.CellValidated, PizzasDataGridView.CellValidated
         TryCast(CType(sender, System.Windows.Forms.DataGridView).Rows(e.RowIndex).DataBoundItem, System.ComponentModel.IEditableObject)?.BeginEdit()
     End Sub
 

@@ -150,11 +150,18 @@ Public Class PedidosTests
             Assert.Equal({"Bruno", "Carla", "Zeca"}, Column(customers, "FirstName"))
             Assert.Equal("Bruno", CType(form.CustomersBindingSource.Current, DataRowView)("FirstName"))
             Assert.Equal({"3"}, Column(orders, "OrderNumber"))
+            ' The same with the value still in the cell's editor when the navigator moves on.
+            customers.CurrentCell = customers.Rows(0).Cells(1)
+            TypeIntoCurrentCell(customers, "Xavier", endEdit:=False)
+            form.BindingNavigatorMoveNextItem.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"Carla", "Xavier", "Zeca"}, Column(customers, "FirstName"))
+            Assert.Equal("Carla", CType(form.CustomersBindingSource.Current, DataRowView)("FirstName"))
             form.CustomersBindingNavigatorSaveItem.PerformClick()
         End Using
         Assert.Equal({"555-0303|1", "555-0101|2", "555-0202|3"}, Query("SELECT PhoneNumber, OrderNumber FROM Orders ORDER BY OrderNumber"))
         Assert.Equal({"2|Pepperoni", "1|Cheese"}, Query("SELECT OrderNumber, Toppings FROM Pizzas WHERE OrderNumber < 3 AND Toppings <> 'Mushroom' ORDER BY rowid"))
-        Assert.Equal({"Zeca"}, Query("SELECT FirstName FROM Customers WHERE PhoneNumber = '555-0101'"))
+        Assert.Equal({"Zeca", "Xavier", "Carla"}, Query("SELECT FirstName FROM Customers ORDER BY PhoneNumber"))
     End Sub
 
     <Fact>
